@@ -1,0 +1,63 @@
+Partial Class CFrmS
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents MenuItemSave As System.Windows.Forms.MenuItem
+    Friend WithEvents MainMenu As System.Windows.Forms.MainMenu
+    Friend WithEvents ContMenu As System.Windows.Forms.ContextMenu
+    Friend WithEvents LblIntro As System.Windows.Forms.Label
+    Friend WithEvents MenuItemDelLine As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemStatus As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemStatusNew As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemStatusModify As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemStatusDelete As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemStatusManage As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem13 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemCancel As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemCancelAll As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeek As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekNow As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekReset As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIO As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOOutput As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOIntput As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOPrint As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOOutputText As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekSelect As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekStat As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOPrint2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEdit As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEditCut As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEditCopy As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEditPaste As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEditSChr As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekRefresh As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekSort As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOStat As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemEditBatch As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekDetail As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekUpdate As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekHidCol As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOStat2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekTableStyle As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOOutputPipe As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem7 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSeekPipeServe As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOInputPipe As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemIOImportFile As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemCopyRows As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemCopyRowsAppend As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem9 As System.Windows.Forms.MenuItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+End Class

@@ -1,0 +1,5 @@
+Imports System.Windows.Forms
+Public Class ClsSplash
+    Friend mode As Int32
+
+End Class

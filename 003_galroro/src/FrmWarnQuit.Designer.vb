@@ -1,0 +1,5 @@
+Partial Class FrmWarnQuit
+    Inherits FrmAutoClose
+
+    Private components As System.ComponentModel.IContainer
+End Class

@@ -1,0 +1,10 @@
+Option Strict Off
+
+Option Explicit On 
+Imports VB = Microsoft.VisualBasic
+Imports System.Net.Sockets
+
+Public Class HttpRequest
+	
+	
+End Class

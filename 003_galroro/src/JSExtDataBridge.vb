@@ -1,0 +1,2 @@
+Public Class JSExtDataBridge
+End Class

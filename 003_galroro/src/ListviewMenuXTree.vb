@@ -1,0 +1,3 @@
+Public Class ListviewMenuXTree
+
+End Class

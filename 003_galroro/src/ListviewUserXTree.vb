@@ -1,0 +1,5 @@
+Public Class ListviewUserXTree
+
+    Friend PwdName As String
+
+End Class

@@ -1,0 +1,4 @@
+Imports System.Windows.Forms
+Imports System.Math
+Module ModEval
+    End Module

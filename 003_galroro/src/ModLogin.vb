@@ -1,0 +1,4 @@
+Module ModLogin
+    Dim LOGINACTION As String
+
+End Module

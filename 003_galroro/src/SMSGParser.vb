@@ -1,0 +1,4 @@
+Public Class SMSGParser
+    Inherits GDBSTPParser
+
+End Class

@@ -1,0 +1,4 @@
+Imports System.Web
+Imports WJGS
+Public Class StatTransformer
+End Class

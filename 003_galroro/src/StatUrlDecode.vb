@@ -1,0 +1,5 @@
+Imports System.Web
+Imports WJGS
+Public Class StatUrlDecode
+
+End Class

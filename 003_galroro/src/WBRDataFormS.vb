@@ -1,0 +1,6 @@
+''' <summary>
+''' Partial class; the base form and the designer setup are in Dataform.Designer.vb.
+''' </summary>
+Public Class WBRDataFormS
+
+End Class

@@ -1,0 +1,2 @@
+Public Class XmlReqBuilder
+End Class

@@ -1,0 +1,10 @@
+Partial Class FrmAutoClose
+    Inherits System.Windows.Forms.Form
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Timer1 As System.Timers.Timer
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+
+End Class
