@@ -158,7 +158,27 @@ Public Class TablePage
         fontNames = Regex.Split(strFontNames, "[;,]")
     End Sub
     Public Function Output(ByVal filename As String) As Boolean
-
+        ' The page is drawn at scale 1 on a white bitmap of the page size and saved as a PNG.
+        Dim ps As PaperSize = DefaultPageSettings.PaperSize
+        Dim bmp As Bitmap
+        If DefaultPageSettings.Landscape Then
+            bmp = New Bitmap(ps.Height, ps.Width)
+        Else
+            bmp = New Bitmap(ps.Width, ps.Height)
+        End If
+        Dim g As Graphics = Graphics.FromImage(bmp)
+        g.Clear(Color.White)
+        Dim result As Integer = DrawPic(g, 1)
+        g.Dispose()
+        Try
+            If result = 0 Then Return False
+            bmp.Save(filename, Imaging.ImageFormat.Png)
+            Return True
+        Catch ex As Exception
+            Return False
+        Finally
+            bmp.Dispose()
+        End Try
     End Function
 
     Private Function DrawPage(ByRef g As Graphics) As Integer

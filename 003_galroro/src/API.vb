@@ -128,5 +128,9 @@ Module api
     ''' instead.
     ''' </summary>
     Public Const INVALID_HANDLE_VALUE = -1
+    Public Const VK_F2 = &H71
+    Public Const VK_F6 = &H75
+    Public Const VK_F11 = &H7A
+    Public Const VK_F12 = &H7B
 
 End Module

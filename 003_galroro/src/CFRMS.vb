@@ -119,6 +119,21 @@ Partial Public Class CFrmS
         SaveChange()
     End Sub
 
+    Private Sub O1l1100l11O10()
+        AllListsHidden = True
+    End Sub
+
+    ''' <summary>
+    ''' Commits the edits made in the form's data.
+    ''' </summary>
+    Private Sub SaveChange()
+        DsMaster.AcceptChanges()
+    End Sub
+
+    Private Sub StartDLGPrint()
+        PrintView(Me)
+    End Sub
+
     Private Sub EmptyProc()
 
     End Sub

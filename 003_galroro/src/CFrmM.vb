@@ -122,6 +122,25 @@ Public Class CFrmM
 
     End Sub
 
+    ''' <summary>
+    ''' Commits the edits made in the form's data.
+    ''' </summary>
+    Private Sub SaveChange()
+        GsData.AcceptChanges()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the current row of the base table.
+    ''' </summary>
+    Private Sub DelLine()
+        Dim cm As CurrencyManager = BindingContext(GsData, Tbn1)
+        If cm.Position >= 0 Then cm.RemoveAt(cm.Position)
+    End Sub
+
+    Private Sub StartDLGPrint()
+        PrintView(Me)
+    End Sub
+
     Private Sub MenuItemSeekUpdate_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 
     End Sub

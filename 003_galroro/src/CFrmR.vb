@@ -159,6 +159,18 @@ Partial Public Class CFrmR
         StartDLGPrint()
     End Sub
 	
+    ''' <summary>
+    ''' Opens the data table selection dialog.
+    ''' </summary>
+    Private Sub StartDlgSel()
+        Dim dlg As New DialogCFrmS
+        dlg.ShowDialog(Me)
+    End Sub
+
+    Private Sub StartDLGPrint()
+        PrintView(Me)
+    End Sub
+
     Private Sub Handler5(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub

@@ -153,6 +153,29 @@ Public Class DataFormM
         DelLine()
     End Sub
 
+    ''' <summary>
+    ''' Commits the edits made in the form's data.
+    ''' </summary>
+    Private Sub SaveChange()
+        MainDs.AcceptChanges()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the current row of the base table.
+    ''' </summary>
+    Private Sub DelLine()
+        Dim cm As CurrencyManager = BindingContext(MainDs, Tbn1)
+        If cm.Position >= 0 Then cm.RemoveAt(cm.Position)
+    End Sub
+
+    Private Sub StartDLGPrint()
+        PrintView(Me)
+    End Sub
+
+    Public Sub AllLists_Hide()
+        AllListsHidden = True
+    End Sub
+
     Friend Sub ResetFlagUpdating()
         IsUpdating = False
     End Sub

@@ -115,6 +115,29 @@ Partial Public Class DataFormS
         AllLists_Hide()
     End Sub
 
+    Private Sub HideLists()
+        AllListsHidden = True
+    End Sub
+
+    ''' <summary>
+    ''' Commits the edits made in the form's data.
+    ''' </summary>
+    Private Sub SaveChange()
+        MainDs.AcceptChanges()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the current row of the base table.
+    ''' </summary>
+    Private Sub DelLine()
+        Dim cm As CurrencyManager = BindingContext(MainDs, Tbn1)
+        If cm.Position >= 0 Then cm.RemoveAt(cm.Position)
+    End Sub
+
+    Private Sub PrintReport2()
+        PrintView(Me)
+    End Sub
+
     Private Sub SetItem(ByVal key As String, ByVal value As String, Optional ByVal flag As Boolean = False)
     End Sub
 
@@ -131,3 +154,8 @@ Partial Public Class DataFormS
     End Sub
 
 End Class
+
+''' <summary>
+''' The handler of DataFormS.UpdateTask, with the signature of DataFormM's UpdateTask.
+''' </summary>
+Public Delegate Sub UpdateTaskEventHandler(ByVal frmnames As String)

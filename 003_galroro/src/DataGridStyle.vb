@@ -84,8 +84,10 @@ Public Class DataGridStyle
     End Property
     Public Property FontSize() As SizeAdjustment
         Get
+            Return _FontSizeAdj
         End Get
         Set(ByVal NewValue As SizeAdjustment)
+            _FontSizeAdj = NewValue
         End Set
     End Property
     Public Property FlatMode() As Boolean

@@ -121,6 +121,14 @@ Partial Public Class DialogCFrmM
     ''' <summary>
     ''' Publicly callable; ResetSel is the only step taken, so other edit state stays as it is.
     ''' </summary>
+    ''' <summary>
+    ''' Puts the filters about to be applied back to the base filters.
+    ''' </summary>
+    Private Sub ResetSel()
+        RecentFilter1 = BaseFilter1
+        RecentFilter2 = BaseFilter2
+    End Sub
+
     Public Sub CancelEdit()
         'just reset whole select sel list
         ResetSel()

@@ -55,6 +55,11 @@ Public Class DialogCFrmS
     Public HshDvFilter1 As Hashtable '带筛选的视
     Public OnlyAddNew As Boolean '仅增新
     Public Subclass As Integer '子模式
+    Private Const 即采集模式 As Integer = 1
+    Private Const 分析模式 As Integer = 2
+    Private Const 定位模式 As Integer = 3
+    Private Const 条件模式 As Integer = 4
+    Private Const 中介反馈模式 As Integer = 5
     Public Condition As String '关联变化的条件值
     Public Context As String '关联变化的字形值
     Public ByKeyCol As String '按照此字段
@@ -237,6 +242,26 @@ Public Class DialogCFrmS
 
     Private Sub HelpKey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         KB.Send(112)
+    End Sub
+
+    ''' <summary>
+    ''' Applies the recent filter to the target view and marks it as located.
+    ''' </summary>
+    Private Sub QuickSeek()
+        TarDV.RowFilter = RecentFilter1
+        SeekMark = 1
+    End Sub
+
+    Private Sub SelectAll()
+        IsSelected1 = True
+    End Sub
+
+    Private Sub UndoSelect()
+        IsSelected1 = False
+    End Sub
+
+    Private Sub ResetSel()
+        RecentFilter1 = BaseFilter1
     End Sub
 
     Private Sub MenuItemStatusManage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

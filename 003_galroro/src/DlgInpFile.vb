@@ -74,4 +74,25 @@ Public Class DlgInpFile
 
     End Sub
 #End Region
+
+    ''' <summary>
+    ''' Lets the user pick the source file and puts its path in the path box.
+    ''' </summary>
+    Private Sub SelectFilePath()
+        If OpenFileDialog1.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+        miPath = OpenFileDialog1.FileName
+        TxtFilePath.Text = miPath
+    End Sub
+
+    ''' <summary>
+    ''' Changes the case of the new column title as CmbTitle chooses: unchanged, upper or lower.
+    ''' </summary>
+    Private Sub ChangeNewTitleCaption()
+        Select Case CmbTitle.SelectedIndex
+            Case 1
+                TxtNewTitle.Text = UCase(TxtNewTitle.Text)
+            Case 2
+                TxtNewTitle.Text = LCase(TxtNewTitle.Text)
+        End Select
+    End Sub
 End Class

@@ -8,11 +8,11 @@ Partial Class DlgSort
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents ListBoxUpDown1 As ListBoxUpDown.ListBoxUpDown
+    Friend WithEvents ListBoxUpDown1 As ListViewUpDown.ListViewUpDown
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents ListBoxUpDown2 As ListBoxUpDown.ListBoxUpDown
+    Friend WithEvents ListBoxUpDown2 As ListViewUpDown.ListViewUpDown
     Friend WithEvents BtnConfirm As System.Windows.Forms.Button
     Friend WithEvents BtnClose As System.Windows.Forms.Button
     Friend WithEvents Chkdesc1 As System.Windows.Forms.CheckBox

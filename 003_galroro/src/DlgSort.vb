@@ -33,6 +33,16 @@ Public Class DlgSort
 
     End Sub
 
+    ''' <summary>
+    ''' Adds the column chosen in list n to the sort columns of that list.
+    ''' </summary>
+    Private Sub ListBoxSelChanged(ByVal n As Integer)
+        Dim lst As ListBox = IIf(n = 1, ListBox1, ListBox2)
+        Dim sortCols As ListViewUpDown.ListViewUpDown = IIf(n = 1, ListBoxUpDown1, ListBoxUpDown2)
+        If lst.SelectedItem Is Nothing Then Exit Sub
+        sortCols.LstMain.Items.Add(New ListViewItem(New String() {lst.SelectedItem.ToString, "", "", ""}))
+    End Sub
+
     Private Sub BtnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
 

@@ -12,6 +12,13 @@ Public Class KB
     Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Int32, ByVal dwExtraInfo As Int32)
     Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long)
     Private Declare Function GetVersionExA Lib "kernel32" (ByVal lpVersionInformation As OSVERSIONINFO) As Int32
+    ''' <summary>
+    ''' Presses and releases the key with virtual-key code vk.
+    ''' </summary>
+    Friend Shared Sub Send(ByVal vk As Byte)
+        keybd_event(vk, 0, 0, 0)
+        keybd_event(vk, 0, KEYEVENTF_KEYUP, 0)
+    End Sub
     Private Structure OSVERSIONINFO
         Dim dwOSVersionInfoSize As Int32
         Dim dwMajorVersion As Int32

@@ -19,6 +19,8 @@ Module ModEntry
             Dim splash As New ClsSplash
             Dim splashThread As New System.Threading.Thread(AddressOf splash.ShowSplash)
             splashThread.Start()
+            ' Mono's drawing is not safe on two threads at once: the splash is drawn first.
+            ClsSplash.Drawn.WaitOne()
         End If
         LogBuffer = ""
         AppClosing = False
@@ -155,7 +157,7 @@ Module ModEntry
             If Not System.IO.File.Exists(IO.Path.GetFullPath(LastFile)) Then
                 LastFile = Nothing
             End If
-            MainFrm = New MFrm
+            MainForm = New MFrm
             LoadPrintSettings(HshPrnSettings)
             InitMainForm()
             Dim dom As AppDomain = AppDomain.CurrentDomain
@@ -164,7 +166,7 @@ Module ModEntry
             AddHandler Application.Idle, AddressOf AppIdle
             SplashState = 4
             ' Blocks until the main form closes.
-            Application.Run(MainFrm)
+            Application.Run(MainForm)
             Exit Sub
         Else
             ' Switches are case-sensitive, so -R and -r are different modes. Any other switch ends
@@ -224,16 +226,16 @@ Module ModEntry
                         If Not LoadConfig() Then
                             End
                         End If
-                        RptForm = New RFrm
-                        RptForm.argDoc = argDoc
+                        RForm = New RFrm
+                        RForm.argDoc = argDoc
                         ' In -S and -R, sargs(2) is the domain argument, so that is what argFile
                         ' receives.
-                        RptForm.argFile = sargs(2)
+                        RForm.argFile = sargs(2)
                         ' In this module only the report modes attach these handlers, and they do
                         ' so before Application.Run.
                         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf UnhandledExceptHandler
                         AddHandler Application.ThreadException, AddressOf UnhandledThreadExceptHandler
-                        Application.Run(RptForm)
+                        Application.Run(RForm)
                         Exit Sub
                     End If
                 Case "-R"
@@ -278,12 +280,12 @@ Module ModEntry
                         If Not LoadConfig() Then
                             End
                         End If
-                        RptForm = New RFrm
-                        RptForm.argDoc = argDoc
-                        RptForm.argFile = sargs(2)
+                        RForm = New RFrm
+                        RForm.argDoc = argDoc
+                        RForm.argFile = sargs(2)
                         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf UnhandledExceptHandler
                         AddHandler Application.ThreadException, AddressOf UnhandledThreadExceptHandler
-                        Application.Run(RptForm)
+                        Application.Run(RForm)
                         Exit Sub
                     End If
                 Case "-r"
@@ -304,12 +306,12 @@ Module ModEntry
                     If Not LoadConfig() Then
                         End
                     End If
-                    RptForm = New RFrm
-                    RptForm.argDoc = argDoc
-                    RptForm.argFile = sargs(2)
+                    RForm = New RFrm
+                    RForm.argDoc = argDoc
+                    RForm.argFile = sargs(2)
                     AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf UnhandledExceptHandler
                     AddHandler Application.ThreadException, AddressOf UnhandledThreadExceptHandler
-                    Application.Run(RptForm)
+                    Application.Run(RForm)
 
                     Exit Sub
                 Case Else

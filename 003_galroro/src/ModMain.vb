@@ -351,6 +351,23 @@ Module ModMain
     Friend Sub DoIdle()
     End Sub
 
+    ' Globals that ModEntry sets at start-up.
+    Friend AppPath, LogBuffer, FieldSeparator, CommentChar, ListSeparator, UpdateDir, LocalVersion As String
+    Friend XmlDir, DynaIpRegKey, UpdateCgi, SpecialChars, ChildSignal, SvrIpLogFile, LastFile As String
+    Friend AppTitle, AppDeveloper, AppVersion, AppCopyright, AppWebsite, AppComment, AppTerm, AppSn As String
+    Friend AppLanguage, NumFmtPrefix, RptNumFmtPrefix, TxtNumFmtPrefix, SingleFmt, DoubleFmt, DecimalFmt, DateTimeFmt As String
+    Friend PageHeader, PageFooter, ClientNetId As String
+    Friend SplashState, LockFlno, SessionCount, DynaIpCount, PageNo, UpdateCount As Integer
+    Friend DefaultRowLimit, RetryCount, RetryNo, ReconnectCount, LoaderMode As Integer
+    Friend AppClosing, SaveOnExit, HasLock, LogFileReady, UpdateChecked, UpdatePending, UpdateRunning As Boolean
+    Friend ChildMode, AutoReconnect, ShowGridLines, ShowToolbar, LowcaseColNames, UseWxLoader As Boolean
+    Friend HshDynaIp, HshCatalogs, HshDomains, HshSessions, HshReports, HshRowsets, HshPrnSettings, HshWxFiles As Hashtable
+    Friend ActiveSession, ActiveReport As Object
+    Friend LastUpdateCheck, StartTime As Date
+    Friend AppEncoding As System.Text.Encoding
+    Friend GsCtx As WJGS.GSContext
+    Friend InvalidXmlChars As Regex
+
 #End Region
 
 End Module

@@ -39,5 +39,20 @@ Public Class RFrm
     Private IsStopped As Boolean
     Private IsBusy As Boolean
 
+    ''' <summary>
+    ''' Logs what the run was given: argFile and each element of argDoc with its value; the value
+    ''' of xxdwp, the password, is never shown.
+    ''' </summary>
+    Private Sub RFrm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        TxtLog.AppendText("argFile=" & argFile & vbCrLf)
+        For Each el As System.Xml.XmlElement In argDoc.DocumentElement.SelectNodes("*")
+            If el.Name = "xxdwp" Then
+                TxtLog.AppendText(el.Name & "=******" & vbCrLf)
+            Else
+                TxtLog.AppendText(el.Name & "=" & el.GetAttribute("value") & vbCrLf)
+            End If
+        Next
+    End Sub
+
 
 End Class

@@ -13,4 +13,11 @@ Public Class TblRltValEvaluation
 
 #End Region
 
+    ''' <summary>
+    ''' The key under which a case of this table's source is kept in phash and chash.
+    ''' </summary>
+    Protected Overrides Function GetHashKey(ByVal mycase As String) As String
+        Return srckey & "." & mycase
+    End Function
+
 End Class

@@ -7,6 +7,21 @@ Public Class loginCfg
         SaveSettings()
     End Sub
 
+    ''' <summary>
+    ''' Writes the dialog's settings into its config element and closes with OK.
+    ''' </summary>
+    Private Sub SaveSettings()
+        docx.SetAttribute("domain", CmbServerDom.Text)
+        docx.SetAttribute("catalog", CmbServerCat.Text)
+        docx.SetAttribute("server", TxtServerUrl.Text)
+        docx.SetAttribute("port", NumUpDownPort.Value.ToString)
+        docx.SetAttribute("account", TxtAccount.Text)
+        docx.SetAttribute("rid", TxtRid.Text)
+        docx.SetAttribute("dynacol", ChkDynaCol.Checked.ToString)
+        docx.SetAttribute("cache", ChkCache.Checked.ToString)
+        DialogResult = Windows.Forms.DialogResult.OK
+    End Sub
+
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' When shown with ShowDialog, setting DialogResult closes this dialog and ShowDialog
         ' returns Cancel; nothing is saved here.

@@ -19,6 +19,10 @@ Partial Public Class rptBrowser
     End Sub
 
 
+    Private Sub Print()
+        AxWebBrowser1.Print()
+    End Sub
+
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Close()
     End Sub

@@ -8,6 +8,15 @@ Partial Public Class webTree
         GetXmlIndex()
     End Sub
 
+    ''' <summary>
+    ''' Loads the index file of the tree's menu folder and rebuilds the tree from it.
+    ''' </summary>
+    Private Sub GetXmlIndex()
+        Dim doc As New Xml.XmlDocument
+        doc.Load(MenuPath & "\index.xml")
+        ResetTree(doc)
+    End Sub
+
     Shared Sub New()
         InterfaceMTC.Startup()
     End Sub

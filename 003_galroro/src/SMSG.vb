@@ -1,0 +1,5 @@
+''' <summary>
+''' A server message (RFrm.Msg).
+''' </summary>
+Public Class SMSG
+End Class
