@@ -1,6 +1,3 @@
-Imports System.IO
-Imports galroro
-
 Public Class LoaderTests
     Public Sub New()
         XmlDir = NewDir()

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports galroro
-
 Public Class ReportStartTests
     <Theory>
     <InlineData("-S demo a+b%2Bc 10.1.2.3 bob")>

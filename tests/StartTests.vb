@@ -1,6 +1,3 @@
-Imports System.IO
-Imports galroro
-
 Public Class StartTests
     ''' <summary>
     ''' Points the program's folders at a copy of its build output.

@@ -1,6 +1,3 @@
-Imports System.Drawing.Printing
-Imports System.Xml
-
 Public Class TablePageTests
     Private ReadOnly page As New TablePage.TablePage
 
