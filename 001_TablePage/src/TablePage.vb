@@ -206,6 +206,10 @@ Public Class TablePage
             Next
 
             '清除画笔
+            penA.Dispose()
+            penB.Dispose()
+            penC.Dispose()
+            penD.Dispose()
             penA = Nothing
             penB = Nothing
             penC = Nothing
@@ -231,8 +235,8 @@ Public Class TablePage
             penD = New Pen(Color.Black, 8)
 
             Dim mmargin As Margins = DefaultPageSettings.Margins
-            Dim x As Integer = mmargin.Left * scale
-            Dim y As Integer = mmargin.Top * scale
+            Dim x As Integer = mmargin.Left
+            Dim y As Integer = mmargin.Top
 
             Dim td As XmlElement
             Dim i As Integer
@@ -242,6 +246,10 @@ Public Class TablePage
             Next
 
             '清除画笔
+            penA.Dispose()
+            penB.Dispose()
+            penC.Dispose()
+            penD.Dispose()
             penA = Nothing
             penB = Nothing
             penC = Nothing
@@ -320,10 +328,8 @@ Public Class TablePage
         If padding <> Nothing Then
             If IsNumeric(padding) Then
                 r = CInt(padding)
-                ' The padding is compared before scaling while w and h are already scaled, so with
-                ' scale 2 a padding of 30 survives in a 100-unit cell because half the scaled
-                ' width is 100.
-                If r > (w / 2) Or r > (h / 2) Then
+                ' The padding is scaled like w and h before it is compared with half the cell.
+                If r * scale > (w / 2) Or r * scale > (h / 2) Then
                     r = 0
                 End If
             Else
@@ -399,20 +405,22 @@ Public Class TablePage
                 If s = Nothing Then
                     zxwriterbmp = CreateBarcode(border, str, w1, h1)
                 Else
-                    ' The font size here is the digit prefix plus the scale itself rather than
-                    ' multiplied by it, so a size of 8 at scale 3 becomes 11.
-                    Dim font1 As New Font(fontNames(fontIndex), CType(s, Single) + IIf(scale > 1, scale, 0), fstyle)
+                    ' The font size is the digit prefix scaled with the page, like the cell.
+                    Dim font1 As New Font(fontNames(fontIndex), CType(s, Single) * scale, fstyle)
                     zxwriterbmp = CreateBarcode(border, str, w1, h1, font1)
+                    font1.Dispose()
                 End If
                 If zxwriterbmp IsNot Nothing Then
                     ' The image is drawn at its own pixel size from the padded corner, not
                     ' stretched to the cell.
                     g.DrawImage(zxwriterbmp, x + r, y + r, zxwriterbmp.Width, zxwriterbmp.Height)
+                    zxwriterbmp.Dispose()
                 End If
                 str = Nothing
             End If
             ' A barcode cell returns here, so it never gets a border or text, even when its
             ' content is empty.
+            strfmt.Dispose()
             Return 1
         End If
 
@@ -467,20 +475,24 @@ Public Class TablePage
         If str <> Nothing Then
             Dim f As Font = textFont
             Dim size As SizeF
-            ' The text is measured against the full cell width but drawn inside the padded
-            ' rectangle.
-            size = g.MeasureString(str, f, w)
+            ' The text is measured against the padded rectangle that it is drawn in.
+            size = g.MeasureString(str, f, CInt(rctText.Width))
 
             ' The font shrinks by 2 points while the text is too tall, stopping once below 7, so
             ' 12 steps to 10, 8 and ends at 6 even if it still overflows.
-            While size.Height > h And size1 >= 7
+            While size.Height > rctText.Height And size1 >= 7
                 size1 = size1 - 2
+                Dim f0 As Font = f
                 f = New Font(f.Name, size1, f.Style)
-                size = g.MeasureString(str, f, w)
+                If f0 IsNot textFont Then f0.Dispose()
+                size = g.MeasureString(str, f, CInt(rctText.Width))
             End While
 
-            g.DrawString(str, f, New SolidBrush(Color.Black), rctText, strfmt)
+            g.DrawString(str, f, Brushes.Black, rctText, strfmt)
+            If f IsNot textFont Then f.Dispose()
         End If
+        textFont.Dispose()
+        strfmt.Dispose()
 
         result = 1
 

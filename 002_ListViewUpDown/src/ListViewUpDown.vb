@@ -70,5 +70,6 @@ Public Class ListViewUpDown
         End If
         diaNew.LV = Me.LstMain
         diaNew.ShowDialog()
+        diaNew.Dispose()
     End Sub
 End Class

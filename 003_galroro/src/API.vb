@@ -43,7 +43,7 @@ Module api
     Public Declare Function GetTickCount Lib "kernel32" () As Integer
     Public Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Public Declare Function OpenMutex Lib "kernel32" Alias "OpenMutexA" (ByVal dwDesiredAccess As Integer, ByVal binherithandle As Integer, ByVal lpname As String) As Integer
-    Public Declare Function CreateMutex Lib "kernel32" Alias "CreateMutexA" (ByVal SecurityAttributes As SECURITY_ATTRIBUTES, ByVal InitialOwner As Integer, ByVal lpname As String) As Integer
+    Public Declare Function CreateMutex Lib "kernel32" Alias "CreateMutexA" (ByRef SecurityAttributes As SECURITY_ATTRIBUTES, ByVal InitialOwner As Integer, ByVal lpname As String) As Integer
     Public Declare Function ReleaseMutex Lib "kernel32.dll" (ByVal hMutex As Integer) As Integer
     ''' <summary>
     ''' Returns INVALID_HANDLE_VALUE (-1) on failure. dwPipeMode combines one PIPE_TYPE_*, one
@@ -68,7 +68,7 @@ Module api
     Declare Function WaitNamedPipe Lib "kernel32" Alias "WaitNamedPipeA" (ByVal lpNamedPipeName As String, ByVal nTimeOut As Integer) As Integer
     Declare Function CreateFile Lib "kernel32" Alias "CreateFileA" (ByVal lpFileName As String, ByVal dwDesiredAccess As Integer, ByVal dwShareMode As Integer, ByVal lpSecurityAttributes As Integer, ByVal dwCreationDisposition As Integer, ByVal dwFlagsAndAttributes As Integer, ByVal hTemplateFile As Integer) As Integer
     Declare Function DisconnectNamedPipe Lib "kernel32" (ByVal hNamedPipe As Integer) As Integer
-    Declare Function GetLastError Lib "kernel32" Alias "GetLastErrorA" () As Integer
+    Declare Function GetLastError Lib "kernel32" () As Integer
 
     ''' <summary>
     ''' Idle time in milliseconds is GetTickCount minus dwTime.

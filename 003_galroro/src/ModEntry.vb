@@ -109,8 +109,8 @@ Module ModEntry
         AppTerm = _T("$app_term")
         AppSn = _T("$app_sn")
         ' Built once here so later code reuses one compiled pattern. It matches any character
-        ' outside the ranges in the class.
-        InvalidXmlChars = New Regex("[^\x09\x0A\x0D\x20-\uD7FF\uE000-\uFFFD\u10000-\u10FFFF]")
+        ' outside the ranges in the class, and a surrogate that is not part of a pair.
+        InvalidXmlChars = New Regex("[^\x09\x0A\x0D\x20-\uD7FF\uE000-\uFFFD\uD800-\uDFFF]|[\uD800-\uDBFF](?![\uDC00-\uDFFF])|(?<![\uD800-\uDBFF])[\uDC00-\uDFFF]")
         PageHeader = _T("$page_header")
         PageFooter = _T("$page_footer")
         SplashState = 6

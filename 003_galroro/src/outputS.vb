@@ -16,7 +16,7 @@ Public Class outputS
     End Sub
     Private Sub BtnCancel_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs)
-        KB.Send(112)
+        DialogResult = DialogResult.Cancel
     End Sub
 
 End Class
