@@ -263,7 +263,6 @@ Public Class TablePage
     End Function
 
     Private Function DrawTd(ByRef tdNode As XmlElement, ByRef g As Graphics, ByVal offset_x As Integer, ByVal offset_y As Integer, Optional ByVal scale As Integer = 1) As Integer
-        Dim result As Integer
         Dim str As String = Nothing
 
         Dim cls, align, valign, padding As String
@@ -338,7 +337,7 @@ Public Class TablePage
         Else
             r = 0
         End If
-        r = (r) * scale
+        r = r * scale
 
         Dim rctBorder As New Rectangle(x, y, w, h)
 
@@ -394,14 +393,8 @@ Public Class TablePage
         If border.StartsWith("barcode-") Then
             If str IsNot Nothing AndAlso str.Length > 0 Then
                 Dim zxwriterbmp As Bitmap
-                Dim w1, h1 As Integer
-                If border = "barcode-qr-code" Then
-                    w1 = w - r - r
-                    h1 = h - r - r
-                Else
-                    w1 = w - r - r
-                    h1 = h - r - r
-                End If
+                Dim w1 As Integer = w - r - r
+                Dim h1 As Integer = h - r - r
                 If s = Nothing Then
                     zxwriterbmp = CreateBarcode(border, str, w1, h1)
                 Else
@@ -494,9 +487,7 @@ Public Class TablePage
         textFont.Dispose()
         strfmt.Dispose()
 
-        result = 1
-
-        Return result
+        Return 1
     End Function
 
     Private Function GetPenByChar(ByVal c As String) As Pen
@@ -555,25 +546,25 @@ Public Class TablePage
 
         Try
             Dim zxingWriter As New BarcodeWriter
-            Dim optionWriterLine1 = New ZXing.Common.EncodingOptions()
-            optionWriterLine1.PureBarcode = False
-            optionWriterLine1.Width = w
-            optionWriterLine1.Height = h
+            Dim writerOptions = New ZXing.Common.EncodingOptions()
+            writerOptions.PureBarcode = False
+            writerOptions.Width = w
+            writerOptions.Height = h
             If fn IsNot Nothing Then
-                optionWriterLine1.Hints.Add(CType(9, EncodeHintType), fn)
+                writerOptions.Hints.Add(CType(9, EncodeHintType), fn)
             Else
                 ' Without a font only the bars are drawn; with one the readable text is printed
                 ' under them.
-                optionWriterLine1.PureBarcode = True
+                writerOptions.PureBarcode = True
             End If
-            optionWriterLine1.Hints.Add(EncodeHintType.CHARACTER_SET, "UTF-8") '字符集，UTF-8表示中文
+            writerOptions.Hints.Add(EncodeHintType.CHARACTER_SET, "UTF-8") '字符集，UTF-8表示中文
             zxingWriter.Format = bcfmt
-            zxingWriter.Options = optionWriterLine1
-            Dim bmpel = zxingWriter.Write(content)
-            If bmpel Is Nothing Then
+            zxingWriter.Options = writerOptions
+            Dim bmp = zxingWriter.Write(content)
+            If bmp Is Nothing Then
                 Return Nothing
             Else
-                Return CType(bmpel, Bitmap)
+                Return bmp
             End If
         Catch ex As Exception
             Return Nothing
@@ -588,7 +579,7 @@ Public Class TablePage
         Dim g As Graphics = e.Graphics
 
         ' HasMorePages is never set, so every job prints one page.
-        Dim result As Integer = DrawPage(g)
+        DrawPage(g)
 
     End Sub
     '在打印页面前，PrintDocument.QueryPageSettings会被重复执行，
