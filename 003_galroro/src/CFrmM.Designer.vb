@@ -145,7 +145,7 @@ Partial Class CFrmM
         '
         'Panel1
         '
-        Me.Panel1.Location = New System.Drawing.Point(-8.0!, -8.0!)
+        Me.Panel1.Location = New System.Drawing.Point(-8, -8)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(1035, 381)
         Me.Panel1.TabIndex = 3
@@ -164,7 +164,7 @@ Partial Class CFrmM
         '
         'Panel3
         '
-        Me.Panel3.Location = New System.Drawing.Point(-8.0!, -8.0!)
+        Me.Panel3.Location = New System.Drawing.Point(-8, -8)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(1022, 368)
         Me.Panel3.TabIndex = 6

@@ -20,7 +20,7 @@ Public Class DialogHideCol
     End Sub
 
     Private Sub BtnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHelp.Click
-        KB.Send(CByte(112))
+        KB.Send(112)
     End Sub
 
     Private Sub BtnConfirm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -27,8 +27,8 @@ Module ModEntry
         SaveOnExit = False
         InitPrintSettings()
         HasLock = False
-        ' Any OpenLock result above zero, after CInt, counts as holding the instance lock.
-        LockFlno = CInt(OpenLock())
+        ' Any OpenLock result above zero counts as holding the instance lock.
+        LockFlno = OpenLock()
         If LockFlno > 0 Then
             HasLock = True
         Else
@@ -160,7 +160,6 @@ Module ModEntry
             MainForm = New MFrm
             LoadPrintSettings(HshPrnSettings)
             InitMainForm()
-            Dim dom As AppDomain = AppDomain.CurrentDomain
             ' Attached before Application.Run, so the handler fires from the first idle of the
             ' message loop.
             AddHandler Application.Idle, AddressOf AppIdle

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Partial class; the base form and the designer setup are in Dataform.Designer.vb.
+''' Partial class; the base form and the designer setup are in WBRDataFormS.Designer.vb.
 ''' </summary>
 Public Class WBRDataFormS
 

@@ -41,9 +41,8 @@ Partial Public Class printTmplt
 
     Private InLoading As Boolean
     Private Sub BtnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
-        ' 2 is DialogResult.Cancel, so on a form shown with ShowDialog this closes it and returns
-        ' Cancel to the caller.
-        DialogResult = 2
+        ' On a form shown with ShowDialog this closes it and returns Cancel to the caller.
+        DialogResult = DialogResult.Cancel
     End Sub
 
     Private GsDataset As WJGS.GSDataset
