@@ -127,9 +127,10 @@ Module ModCommon
         dlg.Document = doc
         If dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
         AddHandler doc.PrintPage, Sub(sender As Object, e As Drawing.Printing.PrintPageEventArgs)
-                                      Dim bmp As New Bitmap(ctl.Width, ctl.Height)
-                                      ctl.DrawToBitmap(bmp, New Rectangle(0, 0, ctl.Width, ctl.Height))
-                                      e.Graphics.DrawImage(bmp, e.MarginBounds.Location)
+                                      Using bmp As New Bitmap(ctl.Width, ctl.Height)
+                                          ctl.DrawToBitmap(bmp, New Rectangle(0, 0, ctl.Width, ctl.Height))
+                                          e.Graphics.DrawImage(bmp, e.MarginBounds.Location)
+                                      End Using
                                   End Sub
         doc.Print()
     End Sub
